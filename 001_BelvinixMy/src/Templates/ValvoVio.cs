@@ -24,7 +24,7 @@ namespace Belvinix.My.Templates
 			Write(" \r\n//Author: Jane Doe\r\n//Date: ");
 			// The date uses day/month/year order, so 5 March prints as 05/03/2024 whatever the
 			// machine culture.
-			Write(global::System.DateTime.Now.ToString("dd/MM/yyyy"));
+			Write(global::System.DateTime.Now.ToString("dd/MM/yyyy", global::System.Globalization.CultureInfo.InvariantCulture));
 			Write(" \r\n#endregion\r\n\r\n");
 			// The generated class gives one static connection and one static transaction to all
 			// code that uses it.
