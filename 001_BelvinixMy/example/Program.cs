@@ -1,8 +1,8 @@
-// Prints the module source that the ValvoVio template generates.
+// Prints the module source that ModuleTemplate generates.
 class Program
 {
 	static void Main()
 	{
-		System.Console.WriteLine(new Belvinix.My.Templates.ValvoVio().TransformText());
+		System.Console.WriteLine(new Belvinix.My.Templates.ModuleTemplate().TransformText());
 	}
 }

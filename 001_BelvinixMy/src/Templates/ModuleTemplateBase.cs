@@ -1,10 +1,10 @@
 namespace Belvinix.My.Templates
 {
 	/// <summary>
-	/// Base class of the ValvoVio template: GenerationEnvironment keeps all text written, and is
+	/// Base class of ModuleTemplate: GenerationEnvironment keeps all text written, and is
 	/// never cleared.
 	/// </summary>
-	public class ValvoVioBase
+	public class ModuleTemplateBase
 	{
 		private readonly global::System.Text.StringBuilder generationEnvironment = new global::System.Text.StringBuilder();
 

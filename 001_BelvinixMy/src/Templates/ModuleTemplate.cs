@@ -1,9 +1,9 @@
 namespace Belvinix.My.Templates
 {
 	[global::System.CodeDom.Compiler.GeneratedCode("Microsoft.VisualStudio.TextTemplating", "11.0.0.0")]
-	public class ValvoVio : ValvoVioBase
+	public class ModuleTemplate : ModuleTemplateBase
 	{
-		public ValvoVio()
+		public ModuleTemplate()
 		{
 		}
 

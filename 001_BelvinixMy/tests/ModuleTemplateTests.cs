@@ -4,7 +4,7 @@ using System.Threading;
 using Belvinix.My.Templates;
 using Xunit;
 
-public class ValvoVioTests
+public class ModuleTemplateTests
 {
 	private static string Today()
 	{
@@ -14,7 +14,7 @@ public class ValvoVioTests
 	[Fact]
 	public void TransformTextWritesVersionDateAndModuleAndRepeatsOnSecondCall()
 	{
-		var template = new ValvoVio();
+		var template = new ModuleTemplate();
 		var text = template.TransformText();
 
 		Assert.Matches(@"//Code created with Belvinix \d+\.\d+\.\d+\.\d+ \r\n", text);
@@ -30,7 +30,7 @@ public class ValvoVioTests
 		Thread.CurrentThread.CurrentCulture = new CultureInfo("de-DE");
 		try
 		{
-			Assert.Contains(Today(), new ValvoVio().TransformText());
+			Assert.Contains(Today(), new ModuleTemplate().TransformText());
 		}
 		finally
 		{
