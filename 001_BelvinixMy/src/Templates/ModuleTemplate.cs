@@ -16,10 +16,7 @@ namespace Belvinix.My.Templates
 			Write("#region \"Author\"\r\n//*********************************\r\n//BELVINIX ORM -\thttp://www.orm-project.example\r\n//*********************************\r\n//Code created with Belvinix ");
 
 			var version = MyProject.Application.Info.Version;
-			Write(global::Microsoft.VisualBasic.CompilerServices.Conversions.ToString(version.Major)
-				+ "." + global::Microsoft.VisualBasic.CompilerServices.Conversions.ToString(version.Minor)
-				+ "." + global::Microsoft.VisualBasic.CompilerServices.Conversions.ToString(version.Build)
-				+ "." + global::Microsoft.VisualBasic.CompilerServices.Conversions.ToString(version.Revision));
+			Write(version.Major + "." + version.Minor + "." + version.Build + "." + version.Revision);
 
 			Write(" \r\n//Author: Jane Doe\r\n//Date: ");
 			// The date uses day/month/year order, so 5 March prints as 05/03/2024 whatever the
